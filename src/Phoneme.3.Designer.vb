@@ -1,0 +1,56 @@
+Partial Class Phoneme
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel18 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurIEN As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxIEN As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel19 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurMuette As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxMuette As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel20 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurIN As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxIN As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel21 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurION As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxion As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel22 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurZ As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxZ As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel23 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurP As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxP As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel24 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurL As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxL As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel25 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurD As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxD As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel26 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurAI As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxAI As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel27 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurIl As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxIl As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel28 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurU As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxU As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel29 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurAN As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxAN As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel30 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurON As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxON As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel31 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurV As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxV As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel32 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurGN As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxGN As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel33 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurJ As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxJ As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel34 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurK As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxK As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel35 As System.Windows.Forms.Panel
+End Class

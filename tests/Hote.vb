@@ -1,0 +1,115 @@
+Imports Word = Microsoft.Office.Interop.Word
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the add-in as the Word stand-in host does, answers the dialogs that open while a job
+''' runs, and reads the document's formatting character by character.
+''' </summary>
+Module Hote
+    Public Const MotsOutils As String = "c:\WordSyllabes\MotsOutils.txt"
+    Public Const Preferences As String = "c:\WordSyllabes\Preferences.txt"
+
+    ''' <summary>
+    ''' A new document holding texte, the add-in started on it with no saved file unless garder,
+    ''' and its ribbon.
+    ''' </summary>
+    Function Demarrer(texte As String, Optional garder As Boolean = False) As WordSyllabes.Ribbon
+        If Not garder Then
+            IO.File.Delete(MotsOutils)
+            IO.File.Delete(Preferences)
+        End If
+        Dim addIn As New WordSyllabes.ThisAddIn(New Word.Application(texte))
+        addIn.ThisAddIn_Startup()
+        Return addIn.CreateRibbonExtensibilityObject()
+    End Function
+
+    Function Document() As Word.Document
+        Return WordSyllabes.Globals.ThisAddIn.Application.ActiveDocument
+    End Function
+
+    Sub Selectionner(debut As Integer, fin As Integer)
+        Document.Range(debut, fin).Select()
+    End Sub
+
+    ''' <summary>
+    ''' One character a document character: lire gives it from that character's formatting.
+    ''' </summary>
+    Function Dessin(lire As Func(Of Word.Range, Char)) As String
+        Dim doc = Document()
+        Return New String(Enumerable.Range(0, doc.Range().End).Select(Function(i) lire(doc.Range(i, i + 1))).ToArray())
+    End Function
+
+    ''' <summary>
+    ''' Font colours: "1" for couleurs(0), "2" for couleurs(1)..., "." for none, "?" for another.
+    ''' </summary>
+    Function Couleurs(ParamArray legende() As Color) As String
+        Return Dessin(Function(r) Chiffre(r.Font.Color, legende))
+    End Function
+
+    Function Fonds(ParamArray legende() As Color) As String
+        Return Dessin(Function(r) Chiffre(r.Shading.BackgroundPatternColor, legende))
+    End Function
+
+    Private Function Chiffre(valeur As Word.WdColor, couleurs() As Color) As Char
+        If valeur = Word.WdColor.wdColorAutomatic Then Return "."c
+        For k = 0 To couleurs.Length - 1
+            If valeur = ColorTranslator.ToOle(couleurs(k)) Then Return CChar(CStr(k + 1))
+        Next
+        Return "?"c
+    End Function
+
+    ''' <summary>
+    ''' Runs action on the next visible form that trouve accepts, from inside the modal loop of the
+    ''' dialog that is open then. A form not found within five seconds is closed with all others, so
+    ''' that a test fails instead of waiting.
+    ''' </summary>
+    Sub Quand(trouve As Func(Of Form, Boolean), action As Action(Of Form))
+        Dim minuterie As New Timer With {.Interval = 50}
+        Dim essais = 0
+        AddHandler minuterie.Tick,
+            Sub()
+                Dim forme = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso trouve(f))
+                essais += 1
+                If forme Is Nothing AndAlso essais < 100 Then Return
+                minuterie.Dispose()
+                If forme IsNot Nothing Then
+                    action(forme)
+                Else
+                    For Each f In Application.OpenForms.Cast(Of Form).ToList()
+                        f.Hide()
+                    Next
+                End If
+            End Sub
+        minuterie.Start()
+    End Sub
+
+    Sub Quand(Of T As Form)(action As Action(Of T))
+        Quand(Function(f) TypeOf f Is T, Sub(f) action(DirectCast(f, T)))
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next open or save dialog with chemin, as a user types it and confirms.
+    ''' </summary>
+    Sub RepondreFichier(chemin As String)
+        Quand(Function(f) f.GetType().Name = "DialogForm",
+              Sub(f)
+                  Dim nom = f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                  nom.Text = chemin
+                  f.Controls.OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+              End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Closes the next message box and gives back its text.
+    ''' </summary>
+    Function FermerMessage() As Func(Of String)
+        Dim texte As String = Nothing
+        Quand(Function(f) f.GetType().Name = "MessageBoxForm",
+              Sub(f)
+                  texte = f.Text
+                  f.Close()
+              End Sub)
+        Return Function() texte
+    End Function
+End Module

@@ -239,7 +239,7 @@ Public Class Phoneme2
         If sd.ShowDialog = Windows.Forms.DialogResult.OK And sd.FileName.Length > 0 Then
             SauvegardeSon2 = sd.FileName
             Try
-                Streamer = New IO.FileStream(SauvegardeSon1, IO.FileMode.Create)
+                Streamer = New IO.FileStream(SauvegardeSon2, IO.FileMode.Create)
 
                 ' Order of entries: br, cr, dr, fr, gr, pr, tr, vr, then bl, cl, fl, gl, pl, tl.
                 ' afficherCouleur reads back by these positions (0–13), so both lists must change
@@ -339,7 +339,7 @@ Public Class Phoneme2
 
             ' The binder has to be set before Deserialize. A file holding any type other than the
             ' allowed lists throws, and that lands in the Catch.
-            Streamer = New IO.FileStream(SauvegardeSon1, IO.FileMode.Open)
+            Streamer = New IO.FileStream(SauvegardeSon2, IO.FileMode.Open)
             Formatter.Binder = New ListeBinder
             ' A list shorter than 14 entries throws part-way through, after some swatches have
             ' already changed.
@@ -390,7 +390,7 @@ Public Class Phoneme2
                 Exit Sub
             End If
 
-            Streamer = New IO.FileStream(SauvegardeSelection1, IO.FileMode.Open)
+            Streamer = New IO.FileStream(SauvegardeSelection2, IO.FileMode.Open)
             Formatter.Binder = New ListeBinder
             listeSelection = Formatter.Deserialize(Streamer)
 
@@ -422,6 +422,18 @@ Public Class Phoneme2
         ChargerSelectionSon()
     End Sub
 
+    Private Sub EnregistrerConfig_Click(sender As Object, e As EventArgs) Handles EnregistrerConfig.Click
+        EnregistrerCouleur()
+    End Sub
+
+    Private Sub ChargerCouleur_Click(sender As Object, e As EventArgs) Handles ChargerCouleur.Click
+        afficherCouleur()
+    End Sub
+
+    Private Sub EnregistrerSelection_Click(sender As Object, e As EventArgs) Handles EnregistrerSelection.Click
+        EnregisterSelectionSon()
+    End Sub
+
     ''' <summary>
     ''' Writes the cluster ticks as a binary-serialized List(Of Boolean), in the alphabetical order
     ''' that ChargerSelectionSon expects.
@@ -440,7 +452,7 @@ Public Class Phoneme2
             SauvegardeSelection2 = sd.FileName
             Try
 
-                Streamer = New IO.FileStream(SauvegardeSelection1, IO.FileMode.Create)
+                Streamer = New IO.FileStream(SauvegardeSelection2, IO.FileMode.Create)
 
                 ' Index 0. Changing this order invalidates selection files that were already
                 ' saved.

@@ -15,6 +15,7 @@ Module Hote
     ''' and its ribbon.
     ''' </summary>
     Function Demarrer(texte As String, Optional garder As Boolean = False) As WordSyllabes.Ribbon
+        Surveiller()
         If Not garder Then
             IO.File.Delete(MotsOutils)
             IO.File.Delete(Preferences)
@@ -23,6 +24,22 @@ Module Hote
         addIn.ThisAddIn_Startup()
         Return addIn.CreateRibbonExtensibilityObject()
     End Function
+
+    Private surveillance As Threading.Timer
+
+    ''' <summary>
+    ''' A test that still runs a minute after it started waits on a dialog that nobody answers:
+    ''' the run stops and fails instead of waiting for ever.
+    ''' </summary>
+    Private Sub Surveiller()
+        If surveillance Is Nothing Then
+            surveillance = New Threading.Timer(Sub()
+                                                   Console.Error.WriteLine("A test is blocked on an open dialog.")
+                                                   Environment.Exit(3)
+                                               End Sub)
+        End If
+        surveillance.Change(60000, Threading.Timeout.Infinite)
+    End Sub
 
     Function Document() As Word.Document
         Return WordSyllabes.Globals.ThisAddIn.Application.ActiveDocument
@@ -111,5 +128,42 @@ Module Hote
                   f.Close()
               End Sub)
         Return Function() texte
+    End Function
+
+    ''' <summary>
+    ''' The controls of type T inside parent, at any depth, whose name starts with debut.
+    ''' </summary>
+    Function Controles(Of T As Control)(parent As Control, debut As String) As List(Of T)
+        Dim liste = parent.Controls.OfType(Of T).Where(Function(c) c.Name.StartsWith(debut)).ToList()
+        For Each enfant As Control In parent.Controls
+            liste.AddRange(Controles(Of T)(enfant, debut))
+        Next
+        Return liste
+    End Function
+
+    Function FichierTemporaire() As String
+        Return IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".dat")
+    End Function
+End Module
+
+Module Cases
+    ''' <summary>
+    ''' The sound or group ticks that the selection files hold: CheckBoxA, CheckBoxBR..., without
+    ''' the silent letters and the designer's numbered boxes.
+    ''' </summary>
+    Function CasesDesSons(f As Form) As List(Of CheckBox)
+        Return Controles(Of CheckBox)(f, "CheckBox").Where(
+            Function(c) c.Name <> "CheckBoxMuette" AndAlso Not Char.IsDigit(c.Name.Last())).ToList()
+    End Function
+
+    ''' <summary>
+    ''' The colour buttons that the colour files hold; Phoneme2's file leaves out the silent letters.
+    ''' </summary>
+    Function BoutonsDeCouleur(f As Form, avecMuette As Boolean) As List(Of Button)
+        Return Controles(Of Button)(f, "Couleur").Where(Function(b) avecMuette OrElse b.Name <> "CouleurMuette").ToList()
+    End Function
+
+    Function Argb(boutons As List(Of Button)) As List(Of Integer)
+        Return boutons.Select(Function(b) b.BackColor.ToArgb()).ToList()
     End Function
 End Module

@@ -1,17 +1,85 @@
+Imports WordSyllabes
+
 Public Class SonsTests
     <Fact>
     Sub Sons_colore_chaque_son_coche_et_le_note_pour_la_palette()
         Dim ruban = Demarrer("maman chante")
-        Quand(Of WordSyllabes.Phoneme)(Sub(f)
-                                            f.CheckBoxAN.Checked = True
-                                            f.CouleurAN.BackColor = Color.Green
-                                            f.col.Checked = True
-                                            f.OK.PerformClick()
-                                        End Sub)
+        Quand(Of Phoneme)(Sub(f)
+                              f.CheckBoxAN.Checked = True
+                              f.CouleurAN.BackColor = Color.Green
+                              f.col.Checked = True
+                              f.OK.PerformClick()
+                          End Sub)
         ruban.Sons_Click(Nothing)
         Assert.Equal("...11...11..", Couleurs(Color.Green))
-        Assert.Equal("[ã] an/m, en/m", WordSyllabes.DefPaletteSon1(0).nom)
-        Assert.Equal(Color.Green, WordSyllabes.DefPaletteSon1(0).couleur)
-        Assert.Equal("", WordSyllabes.DefPaletteSon1(1).nom)
+        Assert.Equal("[ã] an/m, en/m", DefPaletteSon1(0).nom)
+        Assert.Equal(Color.Green, DefPaletteSon1(0).couleur)
+        Assert.Equal("", DefPaletteSon1(1).nom)
+    End Sub
+
+    <Fact>
+    Sub Surligne_met_la_couleur_en_fond_et_gras_souligne_s_ajoutent()
+        Dim ruban = Demarrer("maman")
+        Quand(Of Phoneme)(Sub(f)
+                              f.CheckBoxM.Checked = True
+                              f.CouleurM.BackColor = Color.Yellow
+                              f.Surligne.Checked = True
+                              f.gras.Checked = True
+                              f.souligne.Checked = True
+                              f.OK.PerformClick()
+                          End Sub)
+        ruban.Sons_Click(Nothing)
+        Assert.Equal(".....", Couleurs())
+        Assert.Equal("1.1..", Fonds(Color.Yellow))
+        Assert.Equal("G.G..", Dessin(Function(r) If(r.Font.Bold AndAlso r.Font.Underline, "G"c, "."c)))
+    End Sub
+
+    <Fact>
+    Sub Sons_enregistre_et_recharge_les_36_couleurs()
+        Dim ruban = Demarrer("texte")
+        Dim fichier = FichierTemporaire()
+        Dim avant As List(Of Integer) = Nothing, apres As List(Of Integer) = Nothing
+        Quand(Of Phoneme)(Sub(f)
+                              Dim boutons = BoutonsDeCouleur(f, True)
+                              For k = 0 To boutons.Count - 1
+                                  boutons(k).BackColor = Color.FromArgb(k * 7, 250 - k, 100)
+                              Next
+                              avant = Argb(boutons)
+                              RepondreFichier(fichier)
+                              f.EnregistrerConfig.PerformClick()
+                              boutons.ForEach(Sub(b) b.BackColor = Color.White)
+                              RepondreFichier(fichier)
+                              f.ChargerCouleur.PerformClick()
+                              apres = Argb(boutons)
+                              f.Cancel.PerformClick()
+                          End Sub)
+        ruban.Sons_Click(Nothing)
+        Assert.Equal(36, avant.Count)
+        Assert.Equal(avant, apres)
+        Assert.Equal(fichier, SauvegardeSon1)
+    End Sub
+
+    <Fact>
+    Sub Sons_enregistre_et_recharge_les_35_cases()
+        Dim ruban = Demarrer("texte")
+        Dim fichier = FichierTemporaire()
+        Dim avant As List(Of Boolean) = Nothing, apres As List(Of Boolean) = Nothing
+        Quand(Of Phoneme)(Sub(f)
+                              Dim cases = CasesDesSons(f)
+                              For k = 0 To cases.Count - 1
+                                  cases(k).Checked = (k Mod 3 = 0)
+                              Next
+                              avant = cases.Select(Function(c) c.Checked).ToList()
+                              RepondreFichier(fichier)
+                              f.EnregistrerSelection.PerformClick()
+                              f.BtnDeselectionner.PerformClick()
+                              RepondreFichier(fichier)
+                              f.ChargerSelection.PerformClick()
+                              apres = cases.Select(Function(c) c.Checked).ToList()
+                              f.Cancel.PerformClick()
+                          End Sub)
+        ruban.Sons_Click(Nothing)
+        Assert.Equal(35, avant.Count)
+        Assert.Equal(avant, apres)
     End Sub
 End Class

@@ -141,6 +141,14 @@ Module Hote
         Return liste
     End Function
 
+    ''' <summary>
+    ''' The floating palette of type T that the last click showed.
+    ''' </summary>
+    Function Palette(Of T As Form)() As T
+        Application.DoEvents()
+        Return Application.OpenForms.OfType(Of T).Last(Function(f) f.Visible)
+    End Function
+
     Function FichierTemporaire() As String
         Return IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".dat")
     End Function

@@ -7,8 +7,9 @@ Imports Word = Microsoft.Office.Interop.Word
 ''' runs, and reads the document's formatting character by character.
 ''' </summary>
 Module Hote
-    Public Const MotsOutils As String = "c:\WordSyllabes\MotsOutils.txt"
-    Public Const Preferences As String = "c:\WordSyllabes\Preferences.txt"
+    ' The add-in's files, where Mono puts c:\WordSyllabes\.
+    Public Const MotsOutils As String = "c:/WordSyllabes/MotsOutils.txt"
+    Public Const Preferences As String = "c:/WordSyllabes/Preferences.txt"
 
     ''' <summary>
     ''' A new document holding texte, the add-in started on it with no saved file unless garder,
@@ -78,8 +79,8 @@ Module Hote
 
     ''' <summary>
     ''' Runs action on the next visible form that trouve accepts, from inside the modal loop of the
-    ''' dialog that is open then. A form not found within five seconds is closed with all others, so
-    ''' that a test fails instead of waiting.
+    ''' dialog that is open then. When no form is found within five seconds, or action fails, all
+    ''' forms are closed, so that the test fails instead of waiting.
     ''' </summary>
     Sub Quand(trouve As Func(Of Form, Boolean), action As Action(Of Form))
         Dim minuterie As New Timer With {.Interval = 50}
@@ -90,13 +91,16 @@ Module Hote
                 essais += 1
                 If forme Is Nothing AndAlso essais < 100 Then Return
                 minuterie.Dispose()
-                If forme IsNot Nothing Then
+                Try
+                    If forme Is Nothing Then Throw New TimeoutException("No dialog to answer.")
                     action(forme)
-                Else
+                Catch ex As Exception
+                    ' The dialogs close, so that the test goes on and fails.
+                    Console.Error.WriteLine(ex)
                     For Each f In Application.OpenForms.Cast(Of Form).ToList()
                         f.Hide()
                     Next
-                End If
+                End Try
             End Sub
         minuterie.Start()
     End Sub

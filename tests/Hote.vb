@@ -122,16 +122,16 @@ Module Hote
     End Sub
 
     ''' <summary>
-    ''' Closes the next message box and gives back its text.
+    ''' Closes the next message box; the function tells whether one was shown.
     ''' </summary>
-    Function FermerMessage() As Func(Of String)
-        Dim texte As String = Nothing
+    Function FermerMessage() As Func(Of Boolean)
+        Dim montre = False
         Quand(Function(f) f.GetType().Name = "MessageBoxForm",
               Sub(f)
-                  texte = f.Text
+                  montre = True
                   f.Close()
               End Sub)
-        Return Function() texte
+        Return Function() montre
     End Function
 
     ''' <summary>

@@ -83,3 +83,42 @@ Public Class SonsTests
         Assert.Equal(avant, apres)
     End Sub
 End Class
+
+''' <summary>
+''' Another type in a colour file: a list of colours that would load if the binders let it in.
+''' </summary>
+<Serializable>
+Public Class ListeDerivee
+    Inherits List(Of String)
+End Class
+
+Public Class FichiersTests
+    <Fact>
+    Sub Les_deux_dialogues_refusent_un_fichier_d_un_autre_type()
+        Dim autre = FichierTemporaire()
+        Using flux = IO.File.Create(autre)
+            Dim liste As New ListeDerivee
+            liste.AddRange(Enumerable.Repeat("#123456", 36))
+            Dim formateur As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
+            formateur.Serialize(flux, liste)
+        End Using
+        Dim ruban = Demarrer("texte")
+        Dim messages As New List(Of Func(Of Boolean))
+        Dim avant As New List(Of List(Of Integer)), apres As New List(Of List(Of Integer))
+        Dim charger = Sub(f As Form, bouton As Button, annuler As Button)
+                          avant.Add(Argb(BoutonsDeCouleur(f, True)))
+                          RepondreFichier(autre)
+                          messages.Add(FermerMessage())
+                          bouton.PerformClick()
+                          apres.Add(Argb(BoutonsDeCouleur(f, True)))
+                          annuler.PerformClick()
+                      End Sub
+        Quand(Of Phoneme)(Sub(f) charger(f, f.ChargerCouleur, f.Cancel))
+        ruban.Sons_Click(Nothing)
+        Quand(Of Phoneme2)(Sub(f) charger(f, f.ChargerCouleur, f.Cancel))
+        ruban.Groupes_Click(Nothing)
+        Assert.Equal(2, messages.Count)
+        Assert.True(messages(0)() AndAlso messages(1)())
+        Assert.Equal(avant, apres)
+    End Sub
+End Class

@@ -35,6 +35,21 @@ Public Class SonsTests
     End Sub
 
     <Fact>
+    Sub Au_plus_dix_sons_vont_a_la_palette_mais_tous_sont_colores()
+        Dim ruban = Demarrer("parking")
+        Quand(Of Phoneme)(Sub(f)
+                              CasesDesSons(f).ForEach(Sub(c) c.Checked = True)
+                              f.CouleurING.BackColor = Color.Green
+                              f.col.Checked = True
+                              f.OK.PerformClick()
+                          End Sub)
+        ruban.Sons_Click(Nothing)
+        Assert.Equal("[y] u", DefPaletteSon1(9).nom)
+        Assert.DoesNotContain(DefPaletteSon1, Function(d) d.nom = "[ŋ] ing")
+        Assert.Equal(".....11", Couleurs(Color.Green).Replace("?", "."))
+    End Sub
+
+    <Fact>
     Sub Sons_enregistre_et_recharge_les_36_couleurs()
         Dim ruban = Demarrer("texte")
         Dim fichier = FichierTemporaire()

@@ -17,18 +17,14 @@ Public Class ThisAddIn
     ''' </summary>
     Public liste_outils As New List(Of String)
 
-    Const dossier As String = "c:\WordSyllabes\"
-    Const fichierMotsOutils As String = dossier & "MotsOutils.txt"
-    Const fichierPreferences As String = dossier & "Preferences.txt"
-
     ''' <summary>
-    ''' The path as this system writes it: under Mono the backslash is no separator, and the
-    ''' folder is c:/WordSyllabes below the current folder, where MONO_IOMAP puts the files that
-    ''' SetUpMotsOutils writes.
+    ''' c:\WordSyllabes\ as this system writes it: under Mono the backslash is no separator, and
+    ''' the folder is c:/WordSyllabes below the current folder, where MONO_IOMAP puts the files
+    ''' that SetUpMotsOutils writes.
     ''' </summary>
-    Private Shared Function Chemin(fichier As String) As String
-        Return fichier.Replace("\"c, IO.Path.DirectorySeparatorChar)
-    End Function
+    Shared ReadOnly dossier As String = "c:\WordSyllabes\".Replace("\"c, IO.Path.DirectorySeparatorChar)
+    Shared ReadOnly fichierMotsOutils As String = dossier & "MotsOutils.txt"
+    Shared ReadOnly fichierPreferences As String = dossier & "Preferences.txt"
 
     Public Sub New(application As Word.Application)
         Me.Application = application
@@ -40,12 +36,12 @@ Public Class ThisAddIn
     ''' </summary>
     Public Sub ThisAddIn_Startup()
         Globals.ThisAddIn = Me
-        IO.Directory.CreateDirectory(Chemin(dossier))
-        If IO.File.Exists(Chemin(fichierMotsOutils)) Then
-            liste_outils.AddRange(IO.File.ReadAllLines(Chemin(fichierMotsOutils), System.Text.Encoding.UTF8))
+        IO.Directory.CreateDirectory(dossier)
+        If IO.File.Exists(fichierMotsOutils) Then
+            liste_outils.AddRange(IO.File.ReadAllLines(fichierMotsOutils, System.Text.Encoding.UTF8))
         End If
-        If IO.File.Exists(Chemin(fichierPreferences)) Then
-            Dim lignes() As String = IO.File.ReadAllLines(Chemin(fichierPreferences))
+        If IO.File.Exists(fichierPreferences) Then
+            Dim lignes() As String = IO.File.ReadAllLines(fichierPreferences)
             Syllabe1Defaut = ColorTranslator.FromHtml(lignes(0))
             Syllabe2Defaut = ColorTranslator.FromHtml(lignes(1))
             MuettesDefaut = ColorTranslator.FromHtml(lignes(2))
@@ -59,7 +55,7 @@ Public Class ThisAddIn
     ''' Keeps the choices of the Préférences dialog for the next start, one value a line.
     ''' </summary>
     Public Sub sauvegarderPreferences()
-        IO.File.WriteAllLines(Chemin(fichierPreferences), {ColorTranslator.ToHtml(Syllabe1Defaut),
+        IO.File.WriteAllLines(fichierPreferences, {ColorTranslator.ToHtml(Syllabe1Defaut),
                               ColorTranslator.ToHtml(Syllabe2Defaut), ColorTranslator.ToHtml(MuettesDefaut),
                               SyllabeGras.ToString})
     End Sub

@@ -52,7 +52,11 @@ Class Fenetre
             Dim id = element.Attribute("id").Value
             Dim action = element.Attribute("onAction").Value
             Dim bouton As New Button With {.Text = element.Attribute("label").Value, .AutoSize = True}
-            AddHandler bouton.Click, Sub() CallByName(ruban, action, CallType.Method, New BoutonRuban(id))
+            ' A dialog that ends by Hide leaves this window disabled under Mono: it takes clicks again.
+            AddHandler bouton.Click, Sub()
+                                         CallByName(ruban, action, CallType.Method, New BoutonRuban(id))
+                                         Enabled = True
+                                     End Sub
             barre.Controls.Add(bouton)
         Next
         Controls.Add(page)

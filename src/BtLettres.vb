@@ -2,8 +2,9 @@ Public Class BtLettres
 
     Private Sub CouleurLettres_Click(sender As Object, e As EventArgs)
         Dim clrsCouleurSelection As New ColorDialog
-        clrsCouleurSelection.ShowDialog()
-        CouleurLettres.BackColor = clrsCouleurSelection.Color
+        If clrsCouleurSelection.ShowDialog() = DialogResult.OK Then
+            CouleurLettres.BackColor = clrsCouleurSelection.Color
+        End If
     End Sub
 
     ''' <summary>

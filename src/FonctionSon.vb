@@ -202,9 +202,10 @@ Module FonctionSon
     Sub traitementAn(ByVal couleur As System.Drawing.Color)
         Dim mot As String
 
-        ' Matches "an" not before a vowel or n, "am"/"em" before b or p, and a word-initial "emm".
+        ' Matches "an" not before a vowel or n, "am"/"em" before b or p, and "emm" at the start of a
+        ' word or after its first r.
         ' Every match gets two letters from its start, so "emm" colours only "em".
-        Dim REGEX1 As String = "\ban\b|an\b|an[^aeéêèëiïouyn]|am[bp]|em[bp]|\bemm|\bremm"
+        Dim REGEX1 As String = "\ban\b|an\b|an[^aeéêèëiïouyn]|am[bp]|em[bp]|\bemm|(?<=\br)emm"
 
         For i = 0 To UBound(mots)
             mot = mots(i)
@@ -1156,8 +1157,8 @@ Module FonctionSon
 
             m = Regex.Match(mot, "ess|ecc|eff", RegexOptions.IgnoreCase)
             While m.Success
-                ' When exactly one letter follows and it is e, the e at the match start is
-                ' coloured.
+                ' When exactly one letter follows and it is e, or two follow and they are es, the e
+                ' at the match start is coloured.
                 If m.Index + 4 = mot.Length Then
                     c = Mid(mot, mot.Length, 1)
                     If c = "é" Then
@@ -1171,7 +1172,7 @@ Module FonctionSon
                     c = Mid(mot, mot.Length - 1, 2)
                     If (c = "ée") Or (c = "és") Or (c = "ai") Or (c = "et") Then
                         Exit While
-                    ElseIf c <> "e" Or c <> "es" Then
+                    ElseIf c <> "e" And c <> "es" Then
                         Exit While
                     Else
                         colorier(m.Index + placeMots(i) + depart, 1, couleur)

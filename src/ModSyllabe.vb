@@ -222,7 +222,7 @@ Module ModSyllabe
                         k = 1
                     Else
                         'Gestion des suites de voyelles
-                        If voyelles1.Contains(m(j)) And voyelles1.Contains(m(j - 1)) And m(j) <> m(j - 1) And Not (m(j) = "e" And m(j - 1) = "o") And Not (j > 2 AndAlso m(j - 2) = "g") Then 'éviter les pb de syllabes comme cheval-r
+                        If voyelles1.Contains(m(j)) And voyelles1.Contains(m(j - 1)) And m(j) <> m(j - 1) And Not (m(j) = "e" And m(j - 1) = "o") And Not (j > 1 AndAlso m(j - 2) = "g") Then 'éviter les pb de syllabes comme cheval-r
                             If m <> "eau" And m <> "eaux" Then
                                 k = 1
                             End If

@@ -62,8 +62,6 @@ Public Class PaletteSon2
                         Son10.BackColor = DefPaletteSon1(j).couleur
                         tooltip10.SetToolTip(Son10, DefPaletteSon1(j).nom)
                 End Select
-                ' Buttons past the last one filled are not reset, so they keep the colour and
-                ' tooltip from an earlier fill.
                 i += 1
                 j += 1
             Loop
@@ -108,6 +106,14 @@ Public Class PaletteSon2
             Loop
         Catch ex As Exception
         End Try
+
+        ' Buttons past the last entry lose the colour and name of an earlier fill, so none applies
+        ' a sound that is no longer ticked.
+        Dim bulles() As ToolTip = {tooltip1, tooltip2, tooltip3, tooltip4, tooltip5, tooltip6, tooltip7, tooltip8, tooltip9, tooltip10}
+        For k As Integer = i To 10
+            Me.Controls("Son" & k).BackColor = Color.Empty
+            bulles(k - 1).SetToolTip(Me.Controls("Son" & k), "")
+        Next
 
         ' Outside the Try, so the silent-letter button gets its colour even when filling the sound
         ' buttons failed.

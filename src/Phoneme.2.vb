@@ -39,11 +39,12 @@ Partial Public Class Phoneme
     ''' </summary>
     Private Sub CouleurMuette_Click(sender As Object, e As EventArgs) Handles CouleurMuette.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurMuette.BackColor = MaBoite.Color
-        ' MuettesDefaut takes the button's BackColor, so the stored value and the button always
-        ' match after a pick.
-        MuettesDefaut = CouleurMuette.BackColor
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurMuette.BackColor = MaBoite.Color
+            ' MuettesDefaut takes the button's BackColor, so the stored value and the button always
+            ' match after a pick.
+            MuettesDefaut = CouleurMuette.BackColor
+        End If
     End Sub
 
     ''' <summary>
@@ -381,19 +382,21 @@ Partial Public Class Phoneme
 
 
     ''' <summary>
-    ''' The colour buttons from here on each open a fresh ColorDialog and copy its Color into their
-    ''' own BackColor. The button itself holds the chosen colour for that sound.
+    ''' The colour buttons from here on each open a fresh ColorDialog and, on OK, copy its Color into
+    ''' their own BackColor. The button itself holds the chosen colour for that sound.
     ''' </summary>
     Private Sub CouleurA_Click(sender As Object, e As EventArgs) Handles CouleurA.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurA.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurA.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurEU_Click(sender As Object, e As EventArgs) Handles CouleurEU.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurEU.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurEU.BackColor = MaBoite.Color
+        End If
     End Sub
 
     ''' <summary>
@@ -402,140 +405,163 @@ Partial Public Class Phoneme
     ''' </summary>
     Private Sub CouleurET_Click(sender As Object, e As EventArgs) Handles CouleurEZ.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurEZ.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurEZ.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurAI_Click(sender As Object, e As EventArgs) Handles CouleurAI.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurAI.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurAI.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurO_Click(sender As Object, e As EventArgs) Handles CouleurO.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurO.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurO.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurI_Click(sender As Object, e As EventArgs) Handles CouleurI.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurI.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurI.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurOU_Click(sender As Object, e As EventArgs) Handles CouleurOU.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurOU.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurOU.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurU_Click(sender As Object, e As EventArgs) Handles CouleurU.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurU.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurU.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurB_Click(sender As Object, e As EventArgs) Handles CouleurB.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurB.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurB.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurS_Click(sender As Object, e As EventArgs) Handles CouleurS.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurS.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurS.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurK_Click(sender As Object, e As EventArgs) Handles CouleurK.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurK.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurK.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurD_Click(sender As Object, e As EventArgs) Handles CouleurD.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurD.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurD.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurF_Click(sender As Object, e As EventArgs) Handles CouleurF.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurF.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurF.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurG_Click(sender As Object, e As EventArgs) Handles CouleurG.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurG.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurG.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurJ_Click(sender As Object, e As EventArgs) Handles CouleurJ.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurJ.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurJ.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurL_Click(sender As Object, e As EventArgs) Handles CouleurL.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurL.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurL.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurM_Click(sender As Object, e As EventArgs) Handles CouleurM.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurM.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurM.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurN_Click(sender As Object, e As EventArgs) Handles CouleurN.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurN.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurN.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurGN_Click(sender As Object, e As EventArgs) Handles CouleurGN.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurGN.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurGN.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurP_Click(sender As Object, e As EventArgs) Handles CouleurP.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurP.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurP.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurR_Click(sender As Object, e As EventArgs) Handles CouleurR.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurR.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurR.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurT_Click(sender As Object, e As EventArgs) Handles CouleurT.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurT.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurT.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurV_Click(sender As Object, e As EventArgs) Handles CouleurV.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurV.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurV.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurZ_Click(sender As Object, e As EventArgs) Handles CouleurZ.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurZ.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurZ.BackColor = MaBoite.Color
+        End If
     End Sub
 
     Private Sub CouleurCH_Click(sender As Object, e As EventArgs) Handles CouleurCH.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurCH.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurCH.BackColor = MaBoite.Color
+        End If
     End Sub
 
     ''' <summary>
@@ -544,8 +570,9 @@ Partial Public Class Phoneme
     ''' </summary>
     Private Sub CouleurING_Click(sender As Object, e As EventArgs) Handles CouleurING.Click
         Dim MaBoite = New ColorDialog
-        MaBoite.ShowDialog()
-        CouleurING.BackColor = MaBoite.Color
+        If MaBoite.ShowDialog() = DialogResult.OK Then
+            CouleurING.BackColor = MaBoite.Color
+        End If
     End Sub
 
 End Class

@@ -18,8 +18,9 @@ Partial Public Class Phoneme
 
         Dim colorDialog As New ColorDialog
 
-        colorDialog.ShowDialog()
-        CouleurON.BackColor = colorDialog.Color
+        If colorDialog.ShowDialog() = DialogResult.OK Then
+            CouleurON.BackColor = colorDialog.Color
+        End If
 
     End Sub
 
@@ -27,8 +28,9 @@ Partial Public Class Phoneme
 
         Dim colorDialog As New ColorDialog
 
-        colorDialog.ShowDialog()
-        CouleurION.BackColor = colorDialog.Color
+        If colorDialog.ShowDialog() = DialogResult.OK Then
+            CouleurION.BackColor = colorDialog.Color
+        End If
 
     End Sub
 
@@ -37,8 +39,9 @@ Partial Public Class Phoneme
 
         Dim colorDialog As New ColorDialog
 
-        colorDialog.ShowDialog()
-        CouleurOI.BackColor = colorDialog.Color
+        If colorDialog.ShowDialog() = DialogResult.OK Then
+            CouleurOI.BackColor = colorDialog.Color
+        End If
 
     End Sub
 
@@ -46,8 +49,9 @@ Partial Public Class Phoneme
 
         Dim colorDialog As New ColorDialog
 
-        colorDialog.ShowDialog()
-        CouleurOIN.BackColor = colorDialog.Color
+        If colorDialog.ShowDialog() = DialogResult.OK Then
+            CouleurOIN.BackColor = colorDialog.Color
+        End If
 
     End Sub
 
@@ -55,8 +59,9 @@ Partial Public Class Phoneme
 
         Dim colorDialog As New ColorDialog
 
-        colorDialog.ShowDialog()
-        CouleurAN.BackColor = colorDialog.Color
+        If colorDialog.ShowDialog() = DialogResult.OK Then
+            CouleurAN.BackColor = colorDialog.Color
+        End If
 
     End Sub
 
@@ -64,8 +69,9 @@ Partial Public Class Phoneme
 
         Dim colorDialog As New ColorDialog
 
-        colorDialog.ShowDialog()
-        CouleurIN.BackColor = colorDialog.Color
+        If colorDialog.ShowDialog() = DialogResult.OK Then
+            CouleurIN.BackColor = colorDialog.Color
+        End If
 
     End Sub
 
@@ -73,8 +79,9 @@ Partial Public Class Phoneme
 
         Dim colorDialog As New ColorDialog
 
-        colorDialog.ShowDialog()
-        CouleurUN.BackColor = colorDialog.Color
+        If colorDialog.ShowDialog() = DialogResult.OK Then
+            CouleurUN.BackColor = colorDialog.Color
+        End If
 
     End Sub
 
@@ -82,8 +89,9 @@ Partial Public Class Phoneme
 
         Dim colorDialog As New ColorDialog
 
-        colorDialog.ShowDialog()
-        CouleurIEN.BackColor = colorDialog.Color
+        If colorDialog.ShowDialog() = DialogResult.OK Then
+            CouleurIEN.BackColor = colorDialog.Color
+        End If
 
     End Sub
 
@@ -96,8 +104,9 @@ Partial Public Class Phoneme
 
         Dim colorDialog As New ColorDialog
 
-        colorDialog.ShowDialog()
-        CouleurIl.BackColor = colorDialog.Color
+        If colorDialog.ShowDialog() = DialogResult.OK Then
+            CouleurIl.BackColor = colorDialog.Color
+        End If
     End Sub
 
 
@@ -535,7 +544,7 @@ Partial Public Class Phoneme
 
         Dim listeCouleur As New List(Of String)
 
-        Dim stream As FileStream
+        Dim stream As FileStream = Nothing
         Dim formatter As BinaryFormatter = New BinaryFormatter()
 
         Dim saveDialog As New SaveFileDialog()
@@ -599,6 +608,7 @@ Partial Public Class Phoneme
                 formatter.Serialize(stream, listeCouleur)
                 stream.Close()
             Catch ex As Exception
+                If stream IsNot Nothing Then stream.Close()
                 MsgBox("erreur à la création du fichier des couleurs")
             End Try
 
@@ -616,7 +626,7 @@ Partial Public Class Phoneme
         Dim listeCouleur As New List(Of String)
 
         Dim openDialog As New OpenFileDialog()
-        Dim stream As FileStream
+        Dim stream As FileStream = Nothing
         Dim formatter As BinaryFormatter = New BinaryFormatter()
         ' The binder refuses every type but List(Of String) and List(Of Boolean) before the
         ' formatter builds anything.
@@ -681,6 +691,7 @@ Partial Public Class Phoneme
             CouleurMuette.BackColor = System.Drawing.ColorTranslator.FromHtml(listeCouleur(35))
             stream.Close()
         Catch ex As Exception
+            If stream IsNot Nothing Then stream.Close()
             MsgBox("Erreur lors du traitement du fichier des couleurs")
 
         End Try
@@ -704,7 +715,7 @@ Partial Public Class Phoneme
 
         Dim listeBool As New List(Of Boolean)
         Dim openDialog As New OpenFileDialog()
-        Dim stream As FileStream
+        Dim stream As FileStream = Nothing
         Dim formatter As BinaryFormatter = New BinaryFormatter()
         formatter.Binder = New ListeBinder()
 
@@ -766,6 +777,7 @@ Partial Public Class Phoneme
 
             stream.Close()
         Catch ex As Exception
+            If stream IsNot Nothing Then stream.Close()
             MsgBox("Erreur lors du traitement du fichier des couleurs")
 
         End Try

@@ -10,7 +10,7 @@ Partial Public Class Phoneme
     ''' </summary>
     Sub EnregisterSelectionSon() '' enregistre les paramétres d'ajout de son
         Dim CocheSon As New List(Of Boolean) '' création d'une liste vide de boolean(vrai/faux) 
-        Dim CocheSonfichier As FileStream
+        Dim CocheSonfichier As FileStream = Nothing
         Dim f As New BinaryFormatter
         Dim sfd As New SaveFileDialog
         sfd.DefaultExt = "*.dat"
@@ -72,6 +72,7 @@ Partial Public Class Phoneme
                 f.Serialize(CocheSonfichier, CocheSon) ''enregistre la liste dans le fichier grace au serializer.
                 CocheSonfichier.Close() ''ferme le fichier .
             Catch ex As Exception
+                If CocheSonfichier IsNot Nothing Then CocheSonfichier.Close()
                 MsgBox("Erreur lors du traitement du fichier des couleurs")
             End Try
         End If

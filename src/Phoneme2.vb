@@ -226,7 +226,7 @@ Public Class Phoneme2
     ''' </summary>
     Sub EnregistrerCouleur()
         Dim listeCouleur As New List(Of String)
-        Dim Streamer As IO.FileStream
+        Dim Streamer As IO.FileStream = Nothing
         Dim Formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
         Dim sd As New SaveFileDialog
         Dim Stockage As Color
@@ -309,6 +309,7 @@ Public Class Phoneme2
                 Formatter.Serialize(Streamer, listeCouleur)
                 Streamer.Close()
             Catch ex As Exception
+                If Streamer IsNot Nothing Then Streamer.Close()
                 MsgBox("erreur à la création du fichier des couleurs")
             End Try
         End If
@@ -322,7 +323,7 @@ Public Class Phoneme2
     Sub afficherCouleur()
         '     Job : charge les couleurs pour les sons
         Dim listeCouleur As New List(Of String)
-        Dim Streamer As IO.FileStream
+        Dim Streamer As IO.FileStream = Nothing
         Dim Formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
         Dim sd As New OpenFileDialog
 
@@ -364,6 +365,7 @@ Public Class Phoneme2
 
             Streamer.Close()
         Catch ex As Exception
+            If Streamer IsNot Nothing Then Streamer.Close()
             MsgBox("Erreur lors du traitement du fichier des couleurs")
         End Try
     End Sub
@@ -375,7 +377,7 @@ Public Class Phoneme2
     Sub ChargerSelectionSon()
         '    Job : charge la sélection précédente des phonèmes
         Dim listeSelection As New List(Of Boolean)
-        Dim Streamer As IO.FileStream
+        Dim Streamer As IO.FileStream = Nothing
         Dim Formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
         Dim od As New OpenFileDialog
 
@@ -413,6 +415,7 @@ Public Class Phoneme2
 
             Streamer.Close()
         Catch ex As Exception
+            If Streamer IsNot Nothing Then Streamer.Close()
             MsgBox("Erreur lors du traitement du fichier des couleurs")
         End Try
     End Sub
@@ -440,7 +443,7 @@ Public Class Phoneme2
     ''' </summary>
     Sub EnregisterSelectionSon()
         Dim listeSelection As New List(Of Boolean)
-        Dim Streamer As IO.FileStream
+        Dim Streamer As IO.FileStream = Nothing
         Dim Formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
         Dim sd As New SaveFileDialog
 
@@ -474,6 +477,7 @@ Public Class Phoneme2
                 Formatter.Serialize(Streamer, listeSelection)
                 Streamer.Close()
             Catch ex As Exception
+                If Streamer IsNot Nothing Then Streamer.Close()
                 MsgBox("Erreur lors du traitement du fichier des couleurs")
             End Try
         End If
@@ -496,16 +500,17 @@ Public Class Phoneme2
     End Class
 
     ''' <summary>
-    ''' The dialog's result is not checked. The swatch always takes MyColor.Color, whichever way the
-    ''' dialog was closed.
+    ''' The swatch takes MyColor.Color only when the dialog closes with OK; Cancel keeps the colour
+    ''' it had.
     ''' </summary>
     Private Sub CouleurBR_Click(sender As Object, e As EventArgs) Handles CouleurBR.Click
         '****************************************
         '      DEFINITION DES PALETTES DE COULEURS
         '****************************************
         Dim MyColor As New ColorDialog
-        MyColor.ShowDialog()
-        CouleurBR.BackColor = MyColor.Color
+        If MyColor.ShowDialog() = DialogResult.OK Then
+            CouleurBR.BackColor = MyColor.Color
+        End If
     End Sub
 
     Private Sub CouleurCR_Click(sender As Object, e As EventArgs) Handles CouleurCR.Click
@@ -513,8 +518,9 @@ Public Class Phoneme2
         '      DEFINITION DE LA PALETTE DE COULEUR
         '***************************************
         Dim MyColor As New ColorDialog
-        MyColor.ShowDialog()
-        CouleurCR.BackColor = MyColor.Color
+        If MyColor.ShowDialog() = DialogResult.OK Then
+            CouleurCR.BackColor = MyColor.Color
+        End If
     End Sub
 
     Private Sub CouleurDR_Click(sender As Object, e As EventArgs) Handles CouleurDR.Click
@@ -522,8 +528,9 @@ Public Class Phoneme2
         '      DEFINITION DE LA PALETTE DE COULEURS
         '***************************************
         Dim MyColor As New ColorDialog
-        MyColor.ShowDialog()
-        CouleurDR.BackColor = MyColor.Color
+        If MyColor.ShowDialog() = DialogResult.OK Then
+            CouleurDR.BackColor = MyColor.Color
+        End If
     End Sub
 
     Private Sub CouleurFR_Click(sender As Object, e As EventArgs) Handles CouleurFR.Click
@@ -531,68 +538,79 @@ Public Class Phoneme2
         '      DEFINITION DE LA PALETTE DE COULEURS
         '***************************************
         Dim MyColor As New ColorDialog
-        MyColor.ShowDialog()
-        CouleurFR.BackColor = MyColor.Color
+        If MyColor.ShowDialog() = DialogResult.OK Then
+            CouleurFR.BackColor = MyColor.Color
+        End If
     End Sub
 
     Private Sub CouleurGR_Click(sender As Object, e As EventArgs) Handles CouleurGR.Click
         Dim MyColor As New ColorDialog
-        MyColor.ShowDialog()
-        CouleurGR.BackColor = MyColor.Color
+        If MyColor.ShowDialog() = DialogResult.OK Then
+            CouleurGR.BackColor = MyColor.Color
+        End If
     End Sub
 
     Private Sub CouleurPR_Click(sender As Object, e As EventArgs) Handles CouleurPR.Click
         Dim MyColor As New ColorDialog
-        MyColor.ShowDialog()
-        CouleurPR.BackColor = MyColor.Color
+        If MyColor.ShowDialog() = DialogResult.OK Then
+            CouleurPR.BackColor = MyColor.Color
+        End If
     End Sub
 
     Private Sub CouleurTR_Click(sender As Object, e As EventArgs) Handles CouleurTR.Click
         Dim MyColor As New ColorDialog
-        MyColor.ShowDialog()
-        CouleurTR.BackColor = MyColor.Color
+        If MyColor.ShowDialog() = DialogResult.OK Then
+            CouleurTR.BackColor = MyColor.Color
+        End If
     End Sub
 
     Private Sub CouleurVR_Click(sender As Object, e As EventArgs) Handles CouleurVR.Click
         Dim MyColor As New ColorDialog
-        MyColor.ShowDialog()
-        CouleurVR.BackColor = MyColor.Color
+        If MyColor.ShowDialog() = DialogResult.OK Then
+            CouleurVR.BackColor = MyColor.Color
+        End If
     End Sub
 
     Private Sub CouleurBL_Click(sender As Object, e As EventArgs) Handles CouleurBL.Click
         Dim MyColor As New ColorDialog
-        MyColor.ShowDialog()
-        CouleurBL.BackColor = MyColor.Color
+        If MyColor.ShowDialog() = DialogResult.OK Then
+            CouleurBL.BackColor = MyColor.Color
+        End If
     End Sub
 
     Private Sub CouleurCL_Click(sender As Object, e As EventArgs) Handles CouleurCL.Click
         Dim MyColor As New ColorDialog
-        MyColor.ShowDialog()
-        CouleurCL.BackColor = MyColor.Color
+        If MyColor.ShowDialog() = DialogResult.OK Then
+            CouleurCL.BackColor = MyColor.Color
+        End If
     End Sub
 
     Private Sub CouleurFL_Click(sender As Object, e As EventArgs) Handles CouleurFL.Click
         Dim MyColor As New ColorDialog
-        MyColor.ShowDialog()
-        CouleurFL.BackColor = MyColor.Color
+        If MyColor.ShowDialog() = DialogResult.OK Then
+            CouleurFL.BackColor = MyColor.Color
+        End If
     End Sub
 
     Private Sub CouleurGL_Click(sender As Object, e As EventArgs) Handles CouleurGL.Click
         Dim MyColor As New ColorDialog
-        MyColor.ShowDialog()
-        CouleurGL.BackColor = MyColor.Color
+        If MyColor.ShowDialog() = DialogResult.OK Then
+            CouleurGL.BackColor = MyColor.Color
+        End If
     End Sub
 
     Private Sub CouleurPL_Click(sender As Object, e As EventArgs) Handles CouleurPL.Click
         Dim MyColor As New ColorDialog
-        MyColor.ShowDialog()
-        CouleurPL.BackColor = MyColor.Color
+        If MyColor.ShowDialog() = DialogResult.OK Then
+            CouleurPL.BackColor = MyColor.Color
+        End If
     End Sub
 
     Private Sub CouleurTL_Click(sender As Object, e As EventArgs) Handles CouleurTL.Click
         Dim MyColor As New ColorDialog
-        MyColor.ShowDialog()
-        CouleurTL.BackColor = MyColor.Color
+        If MyColor.ShowDialog() = DialogResult.OK Then
+            CouleurTL.BackColor = MyColor.Color
+        End If
     End Sub
 
     ''' <summary>

@@ -2,20 +2,23 @@ Public Class PreferenceS
 
     Private Sub CouleurSyllabe1_Click(sender As Object, e As EventArgs) Handles CouleurSyllabe1.Click
         Dim ColorDlg As New System.Windows.Forms.ColorDialog
-        ColorDlg.ShowDialog()
-        CouleurSyllabe1.BackColor = ColorDlg.Color
+        If ColorDlg.ShowDialog() = DialogResult.OK Then
+            CouleurSyllabe1.BackColor = ColorDlg.Color
+        End If
     End Sub
 
     Private Sub CouleurSyllabe2_Click(sender As Object, e As EventArgs) Handles CouleurSyllabe2.Click
         Dim ColorDlg As New System.Windows.Forms.ColorDialog
-        ColorDlg.ShowDialog()
-        CouleurSyllabe2.BackColor = ColorDlg.Color
+        If ColorDlg.ShowDialog() = DialogResult.OK Then
+            CouleurSyllabe2.BackColor = ColorDlg.Color
+        End If
     End Sub
 
     Private Sub CouleurMuettes_Click(sender As Object, e As EventArgs) Handles CouleurMuettes.Click
         Dim ColorDlg As New System.Windows.Forms.ColorDialog
-        ColorDlg.ShowDialog()
-        CouleurMuettes.BackColor = ColorDlg.Color
+        If ColorDlg.ShowDialog() = DialogResult.OK Then
+            CouleurMuettes.BackColor = ColorDlg.Color
+        End If
     End Sub
 
     Private Sub Preference_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -69,6 +72,8 @@ Public Class PreferenceS
         CouleurMuettes.BackColor = MuettesDefaut
 
         SyllabeGras = False
+        ' The radio buttons show the mode that OK will save.
+        SyllabeEnGrasN.Checked = True
 
 
     End Sub

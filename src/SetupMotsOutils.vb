@@ -1,5 +1,7 @@
 Public Class SetUpMotsOutils
     Private Sub Cancel_Click(sender As Object, e As EventArgs) Handles Cancel.Click
+        MotsOutil.Items.Clear()
+        transferListeOutilVersListeBox()
         Me.Hide()
     End Sub
 
@@ -51,8 +53,8 @@ Public Class SetUpMotsOutils
     End Sub
 
     ''' <summary>
-    ''' Load fires only on first display; OK and Cancel just hide the form, so later displays keep
-    ''' the list box as last left instead of reloading it.
+    ''' Load fires only on first display; OK and Cancel just hide the form, and Cancel first puts
+    ''' the shared list back in the list box, so later displays show the words last saved.
     ''' </summary>
     Private Sub SetUpMotsOutil_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         MotsOutil.Items.Clear()

@@ -7,6 +7,8 @@ Public Class GroupesTests
         Quand(Of Phoneme2)(Sub(f)
                                f.CheckBoxCR.Checked = True
                                f.CouleurCR.BackColor = Color.Green
+                               AnnulerCouleur()
+                               f.CouleurCR.PerformClick()
                                f.CheckBoxBL.Checked = True
                                f.CouleurBL.BackColor = Color.Orange
                                f.CheckBoxMuette.Checked = True

@@ -122,6 +122,14 @@ Module Hote
     End Sub
 
     ''' <summary>
+    ''' Closes the next colour dialog with Cancel, as a user who changes his mind.
+    ''' </summary>
+    Sub AnnulerCouleur()
+        Quand(Function(f) f.GetType().Name = "DialogForm",
+              Sub(f) Controles(Of Button)(f, "").First(Function(b) b.Text = "Cancel").PerformClick())
+    End Sub
+
+    ''' <summary>
     ''' Closes the next message box; the function tells whether one was shown.
     ''' </summary>
     Function FermerMessage() As Func(Of Boolean)

@@ -4,6 +4,15 @@ Public Class MotsOutilsTests
     <Fact>
     Sub Les_mots_outils_ajoutes_sont_sautes_aussi_apres_un_redemarrage()
         Dim ruban = Demarrer("le chat")
+        Dim apresAnnuler = -1
+        Quand(Of SetUpMotsOutils)(Sub(f)
+                                      f.TextBoxAjouterMot.Text = "chien"
+                                      f.ButtonAjouterMot.PerformClick()
+                                      f.Cancel.PerformClick()
+                                      apresAnnuler = f.MotsOutil.Items.Count
+                                  End Sub)
+        ruban.MotsOutils_Click(Nothing)
+        Assert.Equal(0, apresAnnuler)
         Quand(Of SetUpMotsOutils)(Sub(f)
                                       f.TextBoxAjouterMot.Text = "chat"
                                       f.ButtonAjouterMot.PerformClick()

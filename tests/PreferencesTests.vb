@@ -8,6 +8,8 @@ Public Class PreferencesTests
                                   f.CouleurSyllabe1.BackColor = Color.Green
                                   f.CouleurSyllabe2.BackColor = Color.Orange
                                   f.CouleurMuettes.BackColor = Color.Pink
+                                  AnnulerCouleur()
+                                  f.CouleurMuettes.PerformClick()
                                   f.OK.PerformClick()
                               End Sub)
         ruban.Preferences_Click(Nothing)

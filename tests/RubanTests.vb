@@ -36,21 +36,28 @@ Public Class RubanTests
     End Sub
 
     ''' <summary>
-    ''' Shown again, the palette takes the entries of the last run when its window is activated;
-    ''' with no window manager under Xvfb, the test activates it as the window manager does.
+    ''' Shown again, the palette takes the entries of the last run when its window is activated,
+    ''' and a button past them keeps nothing of an earlier run; with no window manager under Xvfb,
+    ''' the test activates it as the window manager does.
     ''' </summary>
     <Fact>
     Sub La_palette_des_sons_montree_a_nouveau_reprend_le_dernier_passage()
         Dim ruban = Demarrer("texte")
-        ruban.PaletteSons_Click(Nothing)
+        Dim activer = Sub(palette As PaletteSon2) GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(palette, {EventArgs.Empty})
         DefPaletteSon1(0).nom = "[a] a"
         DefPaletteSon1(0).couleur = Color.Purple
-        DefPaletteSon1(1).nom = ""
+        DefPaletteSon1(1).nom = "[i] i"
+        DefPaletteSon1(1).couleur = Color.Orange
+        DefPaletteSon1(2).nom = ""
         DefPaletteSon2(0).nom = ""
         ruban.PaletteSons_Click(Nothing)
+        activer(Palette(Of PaletteSon2)())
+        DefPaletteSon1(1).nom = ""
+        ruban.PaletteSons_Click(Nothing)
         Dim p = Palette(Of PaletteSon2)()
-        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p, {EventArgs.Empty})
+        activer(p)
         Assert.Equal(Color.Purple, p.Son1.BackColor)
+        Assert.Equal(p.Son3.BackColor, p.Son2.BackColor)
         p.Fermer.PerformClick()
     End Sub
 End Class

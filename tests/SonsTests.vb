@@ -4,9 +4,14 @@ Public Class SonsTests
     <Fact>
     Sub Sons_colore_chaque_son_coche_et_le_note_pour_la_palette()
         Dim ruban = Demarrer("maman chante")
+        Dim muette = MuettesDefaut
         Quand(Of Phoneme)(Sub(f)
                               f.CheckBoxAN.Checked = True
                               f.CouleurAN.BackColor = Color.Green
+                              AnnulerCouleur()
+                              f.CouleurAN.PerformClick()
+                              AnnulerCouleur()
+                              f.CouleurMuette.PerformClick()
                               f.col.Checked = True
                               f.OK.PerformClick()
                           End Sub)
@@ -15,6 +20,21 @@ Public Class SonsTests
         Assert.Equal("[ã] an/m, en/m", DefPaletteSon1(0).nom)
         Assert.Equal(Color.Green, DefPaletteSon1(0).couleur)
         Assert.Equal("", DefPaletteSon1(1).nom)
+        Assert.Equal(muette, MuettesDefaut)
+    End Sub
+
+    <Theory>
+    <InlineData("CheckBoxAN", "remmener", ".11.....")>
+    <InlineData("CheckBoxAI", "presses", "..1....")>
+    Sub Les_regles_d_un_son_colorent_ses_lettres(caseDuSon As String, mot As String, attendu As String)
+        Dim ruban = Demarrer(mot)
+        Quand(Of Phoneme)(Sub(f)
+                              CasesDesSons(f).First(Function(c) c.Name = caseDuSon).Checked = True
+                              f.col.Checked = True
+                              f.OK.PerformClick()
+                          End Sub)
+        ruban.Sons_Click(Nothing)
+        Assert.Equal(attendu, Couleurs(Color.Red))
     End Sub
 
     <Fact>

@@ -44,10 +44,13 @@ Class Fenetre
             Dim id = element.Attribute("id").Value
             Dim action = element.Attribute("onAction").Value
             Dim bouton As New Button With {.Text = element.Attribute("label").Value, .AutoSize = True}
-            ' A dialog that ends by Hide leaves this window disabled under Mono: it takes clicks again.
+            ' A dialog that ends by Hide leaves the other windows (this one, an open palette) disabled
+            ' under Mono: they take clicks again.
             AddHandler bouton.Click, Sub()
                                          CallByName(ruban, action, CallType.Method, New BoutonRuban(id))
-                                         Enabled = True
+                                         For Each fenetre As Form In Application.OpenForms
+                                             fenetre.Enabled = True
+                                         Next
                                      End Sub
             barre.Controls.Add(bouton)
         Next

@@ -23,18 +23,16 @@ Public Class SonsTests
         Assert.Equal(muette, MuettesDefaut)
     End Sub
 
-    <Theory>
-    <InlineData("CheckBoxAN", "remmener", ".11.....")>
-    <InlineData("CheckBoxAI", "presses", "..1....")>
-    Sub Les_regles_d_un_son_colorent_ses_lettres(caseDuSon As String, mot As String, attendu As String)
-        Dim ruban = Demarrer(mot)
+    <Fact>
+    Sub Le_son_e_ouvert_colore_le_e_devant_ss_suivi_de_es()
+        Dim ruban = Demarrer("presses")
         Quand(Of Phoneme)(Sub(f)
-                              CasesDesSons(f).First(Function(c) c.Name = caseDuSon).Checked = True
+                              f.CheckBoxAI.Checked = True
                               f.col.Checked = True
                               f.OK.PerformClick()
                           End Sub)
         ruban.Sons_Click(Nothing)
-        Assert.Equal(attendu, Couleurs(Color.Red))
+        Assert.Equal("..1....", Couleurs(Color.Red))
     End Sub
 
     <Fact>

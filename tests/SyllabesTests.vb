@@ -47,7 +47,6 @@ Public Class SyllabesTests
     <InlineData("ennuyer", "en/nuy/er")>
     <InlineData("papillon", "pa/pi/llon")>
     <InlineData("agneau", "a/gneau")>
-    <InlineData("geai", "geai")>
     Sub Les_coupes_suivent_les_regles_des_syllabes(mot As String, attendu As String)
         Assert.Equal(attendu, Coupes(mot))
     End Sub

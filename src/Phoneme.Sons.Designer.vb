@@ -1,6 +1,58 @@
 Partial Class Phoneme
     Inherits System.Windows.Forms.Form
 
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurA As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxA As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurEU As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxEU As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurO As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxO As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurUN As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxUN As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurB As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxB As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurF As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxF As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurM As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxM As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurR As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxR As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurCH As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxCH As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurOI As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxOI As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurI As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxI As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurS As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxS As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurG As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxG As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel14 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurN As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxN As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel15 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurT As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxT As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel16 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurING As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxING As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel17 As System.Windows.Forms.Panel
+    Friend WithEvents CouleurOIN As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxOIN As System.Windows.Forms.CheckBox
     Friend WithEvents Panel18 As System.Windows.Forms.Panel
     Friend WithEvents CouleurIEN As System.Windows.Forms.Button
     Friend WithEvents CheckBoxIEN As System.Windows.Forms.CheckBox

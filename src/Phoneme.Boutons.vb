@@ -399,11 +399,7 @@ Partial Public Class Phoneme
         End If
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause, not the method name, ties this handler to CouleurEZ. Renaming the method
-    ''' changes nothing, but removing the clause unhooks the button.
-    ''' </summary>
-    Private Sub CouleurET_Click(sender As Object, e As EventArgs) Handles CouleurEZ.Click
+    Private Sub CouleurEZ_Click(sender As Object, e As EventArgs) Handles CouleurEZ.Click
         Dim MaBoite = New ColorDialog
         If MaBoite.ShowDialog() = DialogResult.OK Then
             CouleurEZ.BackColor = MaBoite.Color

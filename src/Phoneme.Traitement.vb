@@ -97,10 +97,9 @@ Partial Public Class Phoneme
 
 
     ''' <summary>
-    ''' Despite its name, this handler is wired to CouleurIl and sets the colour used for the
-    ''' "(a/e/eu) il" sound.
+    ''' Sets the colour used for the "(a/e/eu) il" sound.
     ''' </summary>
-    Private Sub CouleurAIL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurIl.Click
+    Private Sub CouleurIl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurIl.Click
 
         Dim colorDialog As New ColorDialog
 

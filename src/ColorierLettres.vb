@@ -104,7 +104,7 @@ Module ColorierLettres
             r.Font.Underline = True
         End If
         If PhonemeCoul Then
-            r.Font.Color = CType(cOLE, Word.WdColor)
+            r.Font.Color = cOLE
         End If
 
         r = Nothing

@@ -347,7 +347,7 @@ Module ModSyllabe
 
                 'Coloriage du Mot Syllabe
                 total = depart
-                texteSyllabeSplited = texteSyllabe.Split(CType("/", String))
+                texteSyllabeSplited = texteSyllabe.Split("/")
                 For k = 0 To UBound(texteSyllabeSplited)
                     taillesyl = texteSyllabeSplited(k).Length
                     ' Only the first character is tested. A piece starting with punctuation is

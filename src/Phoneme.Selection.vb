@@ -16,7 +16,7 @@ Partial Public Class Phoneme
         sfd.DefaultExt = "*.dat"
         sfd.Filter = "DAT Files|*.dat"
         ' Opens the dialog on the last path used, so saving again offers the same file.
-        sfd.FileName = (SauvegardeSelection1)
+        sfd.FileName = SauvegardeSelection1
         ' The length test rejects an empty path even when the dialog returns OK.
         If sfd.ShowDialog = Windows.Forms.DialogResult.OK And sfd.FileName.Length > 0 _
                 Then ''montre une boite de dialoque qui permet de choisir un chemin de fichier.

@@ -30,7 +30,7 @@ Public Class PreferenceS
     Private Sub OK_Click(sender As Object, e As EventArgs) Handles OK.Click
         ' In bold mode the syllable buttons hold an empty colour, so the saved syllable colours
         ' are kept instead of overwritten.
-        If SyllabeEnGrasO.Checked = Not True Then
+        If SyllabeEnGrasO.Checked = False Then
             Syllabe1Defaut = CouleurSyllabe1.BackColor
             Syllabe2Defaut = CouleurSyllabe2.BackColor
         End If

@@ -43,7 +43,6 @@ Public Class SetUpMotsOutils
     End Sub
 
     Private Sub ButtonSupprimerMot_Click(sender As Object, e As EventArgs) Handles ButtonSupprimerMot.Click
-        Dim motSelectionne As String = MotsOutil.SelectedItem
         MotsOutil.Items.Remove(MotsOutil.SelectedItem)
     End Sub
 

@@ -194,7 +194,7 @@ Public Class Phoneme2
     ''' checked.
     ''' </summary>
     Private Sub BtnDeselectionner_Click(sender As Object, e As EventArgs) Handles BtnDeselectionner.Click
-        'job : désélectionne toutes les checkbox sons
+        'désélectionne toutes les checkbox sons
         '    Déselectionner toutes les cases à cocher
 
         CheckBoxBR.Checked = False
@@ -229,7 +229,6 @@ Public Class Phoneme2
         Dim Streamer As IO.FileStream = Nothing
         Dim Formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
         Dim sd As New SaveFileDialog
-        Dim Stockage As Color
 
         ' An empty name, or a cancelled dialog, skips the write entirely.
         sd.DefaultExt = "*.dat"
@@ -244,64 +243,23 @@ Public Class Phoneme2
                 ' Order of entries: br, cr, dr, fr, gr, pr, tr, vr, then bl, cl, fl, gl, pl, tl.
                 ' afficherCouleur reads back by these positions (0–13), so both lists must change
                 ' together.
-                Stockage = CouleurBR.BackColor
                 ' ToHtml gives a name for known colours (Color.Red gives "Red") and "#RRGGBB"
                 ' otherwise (255, 0, 128 gives "#FF0080"). Alpha is dropped.
-                Dim mystringBR = ColorTranslator.ToHtml(Stockage)
-                listeCouleur.Add(mystringBR)
-
-                Stockage = CouleurCR.BackColor
-                Dim mystringCR = ColorTranslator.ToHtml(Stockage)
-                listeCouleur.Add(mystringCR)
-
-                Stockage = CouleurDR.BackColor
-                Dim mystringDR = ColorTranslator.ToHtml(Stockage)
-                listeCouleur.Add(mystringDR)
-
-                Stockage = CouleurFR.BackColor
-                Dim mystringFR = ColorTranslator.ToHtml(Stockage)
-                listeCouleur.Add(mystringFR)
-
-                Stockage = CouleurGR.BackColor
-                Dim mystringGR = ColorTranslator.ToHtml(Stockage)
-                listeCouleur.Add(mystringGR)
-
-                Stockage = CouleurPR.BackColor
-                Dim mystringPR = ColorTranslator.ToHtml(Stockage)
-                listeCouleur.Add(mystringPR)
-
-                Stockage = CouleurTR.BackColor
-                Dim mystringTR = ColorTranslator.ToHtml(Stockage)
-                listeCouleur.Add(mystringTR)
-
-                Stockage = CouleurVR.BackColor
-                Dim mystringVR = ColorTranslator.ToHtml(Stockage)
-                listeCouleur.Add(mystringVR)
-
-                '리스트 2
-                Stockage = CouleurBL.BackColor
-                Dim mystringBL = ColorTranslator.ToHtml(Stockage)
-                listeCouleur.Add(mystringBL)
-
-                Stockage = CouleurCL.BackColor
-                Dim mystringCL = ColorTranslator.ToHtml(Stockage)
-                listeCouleur.Add(mystringCL)
-
-                Stockage = CouleurFL.BackColor
-                Dim mystringFL = ColorTranslator.ToHtml(Stockage)
-                listeCouleur.Add(mystringFL)
-
-                Stockage = CouleurGL.BackColor
-                Dim mystringGL = ColorTranslator.ToHtml(Stockage)
-                listeCouleur.Add(mystringGL)
-
-                Stockage = CouleurPL.BackColor
-                Dim mystringPL = ColorTranslator.ToHtml(Stockage)
-                listeCouleur.Add(mystringPL)
-
-                Stockage = CouleurTL.BackColor
-                Dim mystringTL = ColorTranslator.ToHtml(Stockage)
-                listeCouleur.Add(mystringTL)
+                listeCouleur.Add(ColorTranslator.ToHtml(CouleurBR.BackColor))
+                listeCouleur.Add(ColorTranslator.ToHtml(CouleurCR.BackColor))
+                listeCouleur.Add(ColorTranslator.ToHtml(CouleurDR.BackColor))
+                listeCouleur.Add(ColorTranslator.ToHtml(CouleurFR.BackColor))
+                listeCouleur.Add(ColorTranslator.ToHtml(CouleurGR.BackColor))
+                listeCouleur.Add(ColorTranslator.ToHtml(CouleurPR.BackColor))
+                listeCouleur.Add(ColorTranslator.ToHtml(CouleurTR.BackColor))
+                listeCouleur.Add(ColorTranslator.ToHtml(CouleurVR.BackColor))
+                'liste 2
+                listeCouleur.Add(ColorTranslator.ToHtml(CouleurBL.BackColor))
+                listeCouleur.Add(ColorTranslator.ToHtml(CouleurCL.BackColor))
+                listeCouleur.Add(ColorTranslator.ToHtml(CouleurFL.BackColor))
+                listeCouleur.Add(ColorTranslator.ToHtml(CouleurGL.BackColor))
+                listeCouleur.Add(ColorTranslator.ToHtml(CouleurPL.BackColor))
+                listeCouleur.Add(ColorTranslator.ToHtml(CouleurTL.BackColor))
 
 
                 ' Any failure in this block, including opening the file, ends in the single
@@ -321,7 +279,7 @@ Public Class Phoneme2
     ''' order.
     ''' </summary>
     Sub afficherCouleur()
-        '     Job : charge les couleurs pour les sons
+        'charge les couleurs pour les sons
         Dim listeCouleur As New List(Of String)
         Dim Streamer As IO.FileStream = Nothing
         Dim Formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
@@ -355,7 +313,7 @@ Public Class Phoneme2
             CouleurTR.BackColor = ColorTranslator.FromHtml(listeCouleur(6))
             CouleurVR.BackColor = ColorTranslator.FromHtml(listeCouleur(7))
 
-            '리스트 2
+            'liste 2
             CouleurBL.BackColor = ColorTranslator.FromHtml(listeCouleur(8))
             CouleurCL.BackColor = ColorTranslator.FromHtml(listeCouleur(9))
             CouleurFL.BackColor = ColorTranslator.FromHtml(listeCouleur(10))
@@ -375,7 +333,7 @@ Public Class Phoneme2
     ''' part of this file.
     ''' </summary>
     Sub ChargerSelectionSon()
-        '    Job : charge la sélection précédente des phonèmes
+        'charge la sélection précédente des phonèmes
         Dim listeSelection As New List(Of Boolean)
         Dim Streamer As IO.FileStream = Nothing
         Dim Formatter As New Runtime.Serialization.Formatters.Binary.BinaryFormatter

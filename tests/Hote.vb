@@ -3,8 +3,8 @@ Imports Word = Microsoft.Office.Interop.Word
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Starts the add-in as the Word stand-in host does, answers the dialogs that open while a job
-''' runs, and reads the document's formatting character by character.
+''' Starts the add-in as the Word stand-in host does, answers the dialogs that open while a ribbon
+''' command runs, and reads the document's formatting character by character.
 ''' </summary>
 Module Hote
     ' The add-in's files, where Mono puts c:\WordSyllabes\.

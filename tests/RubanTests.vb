@@ -3,7 +3,7 @@ Imports System.Xml.Linq
 
 Public Class RubanTests
     <Fact>
-    Sub Le_ruban_a_un_bouton_par_job_relie_a_son_rappel()
+    Sub Le_ruban_a_un_bouton_par_commande_relie_a_son_rappel()
         Dim ruban = Demarrer("texte")
         Dim ns As XNamespace = "http://schemas.microsoft.com/office/2009/07/customui"
         Dim boutons = XDocument.Parse(ruban.GetCustomUI("Microsoft.Word.Document")).Descendants(ns + "button").ToList()
